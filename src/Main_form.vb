@@ -161,10 +161,9 @@ Public Class Main_form
 
 
         Dim _lines() As String
-        ' Stray LF characters are dropped and the text is split on CR, so CRLF or CR-only input
-        ' both give one entry per line. A trailing line break adds one empty entry, which still
-        ' becomes a row.
-        _lines = txt_input.Text.Replace(Chr(10).ToString, "").Split(vbCr)
+        ' The text is split at every CRLF, CR or LF, so each line gives one entry. A trailing
+        ' line break adds one empty entry, which still becomes a row.
+        _lines = txt_input.Text.Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None)
         Select Case (DirectCast(cmb_korttyp.SelectedItem, Settings).columns)
             Case 1
                 _listofr2c = New List(Of Kortrad2c)

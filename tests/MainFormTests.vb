@@ -5,4 +5,11 @@ Public Class MainFormTests
             Assert.Equal({"Alpha", "Beta"}, f.cmb_korttyp.Items.Cast(Of Settings).Select(Function(s) s.namn))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Sort_splits_lines_ending_in_lf_cr_or_crlf()
+        Using f = OpenMain(Card("One", 1, 2, "UP", 0, 1, "x"))
+            Assert.Equal({"a|x", "b|x", "c|x", "d|x", "|x"}, Sort(f, 0, "a" & vbLf & "b" & vbCrLf & "c" & vbCr & "d" & vbLf))
+        End Using
+    End Sub
 End Class

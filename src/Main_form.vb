@@ -418,7 +418,7 @@ Public Class Main_form
 
             If r.visa.Count - 1 > hcount Then
                 For i = 2 To r.visa.Count - 1 - hcount + 1
-                    ListView_out.Columns.Add("Data" & r.visa.Count - 1)
+                    ListView_out.Columns.Add("Data" & hcount + i - 1)
                 Next
                 hcount = r.visa.Count - 1
             End If

@@ -1,4 +1,6 @@
 Public Class MainFormTests
+    Private Const SixLines = "0" & vbCrLf & "1" & vbCrLf & "2" & vbCrLf & "3" & vbCrLf & "4" & vbCrLf & "5"
+
     <Fact>
     Public Sub Start_lists_the_card_types_in_sortcr_order()
         Using f = OpenMain(Card("Beta", 1, 1, "UP", 0, 2, "b"), Card("Alpha", 1, 1, "UP", 0, 1, "a"))
@@ -40,7 +42,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub Sort_columns2_down_pairs_each_block_from_both_ends()
         Using f = OpenMain(Card("Down", 2, 2, "DOWN", 3, 1, "t0", "t1", "t2", "{NUMB}"))
-            Assert.Equal({"0|3|t0|1", "1|2|t1|t2", "4||t0|2", "5||t1|t2"}, Sort(f, 0, "0" & vbCrLf & "1" & vbCrLf & "2" & vbCrLf & "3" & vbCrLf & "4" & vbCrLf & "5"))
+            Assert.Equal({"0|3|t0|1", "1|2|t1|t2", "4||t0|2", "5||t1|t2"}, Sort(f, 0, SixLines))
             Assert.Equal({"Data0", "Data1", "Statdat1", "Statdat2"}, Headers(f))
         End Using
     End Sub
@@ -48,7 +50,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub Sort_columns2_up_pairs_each_line_with_the_one_turn_below()
         Using f = OpenMain(Card("Up", 2, 2, "UP", 3, 1, "t0", "t1", "t2", "{NUMB}"))
-            Assert.Equal({"0|2|t0|1", "1|3|t1|t2", "4||t0|2", "5||t1|t2"}, Sort(f, 0, "0" & vbCrLf & "1" & vbCrLf & "2" & vbCrLf & "3" & vbCrLf & "4" & vbCrLf & "5"))
+            Assert.Equal({"0|2|t0|1", "1|3|t1|t2", "4||t0|2", "5||t1|t2"}, Sort(f, 0, SixLines))
         End Using
     End Sub
 

@@ -458,7 +458,6 @@ Public Class Main_form
 
     Private Sub Button_kopiera_Click_1(sender As Object, e As EventArgs) Handles Button_kopiera.Click
 
-        My.Computer.Clipboard.Clear()
         Dim d = ""
 
         For Each r In ListView_out.Items
@@ -475,6 +474,7 @@ Public Class Main_form
         ' Input and table are cleared only after the clipboard write succeeds. On failure both
         ' stay, so the run need not be repeated.
         Try
+            My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(d)
             txt_input.Clear()
             ListView_out.Clear()

@@ -33,6 +33,7 @@ Public Class Settings_form
     End Sub
 
     Private Sub Button_open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_open.Click
+        If ComboBox_product.SelectedItem Is Nothing Then Exit Sub
         ' The selected list item itself becomes the edited object; refresh_data then reloads the
         ' list from XML, so it is no longer one of the list's items.
         BindingSource_settings.DataSource = CType(ComboBox_product.SelectedItem, Settings)
@@ -51,6 +52,7 @@ Public Class Settings_form
     End Sub
 
     Private Sub Button_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_del.Click
+        If ComboBox_product.SelectedItem Is Nothing Then Exit Sub
         XML_wrapper.Delete_xml_data(CType(ComboBox_product.SelectedItem, Settings))
         BindingSource_settings.DataSource = New Settings
         refresh_data()

@@ -18,13 +18,13 @@ Public Class XML_wrapper
         Dim elem2 As XmlElement
         elem2 = doc.CreateElement("Tags")
 
-        ' The loop includes stopp, so stopp 3 gives T elements 0 to 3. A non-empty tags list
-        ' therefore needs at least stopp+1 items.
+        ' The loop includes stopp, so stopp 3 gives T elements 0 to 3. T elements past the end of
+        ' the tags list stay empty.
         For i = 0 To settings.stopp
             Dim elem As XmlElement
             elem = doc.CreateElement("T")
             elem.SetAttribute("ID", i.ToString)
-            If settings.tags.Count > 0 Then
+            If i < settings.tags.Count Then
                 elem.InnerText = settings.tags(i)
             End If
             elem2.AppendChild(elem)

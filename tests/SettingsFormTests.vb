@@ -21,10 +21,12 @@ Public Class SettingsFormTests
             Assert.Equal({"Box", "2", "2", "DOWN", "3", "5"}, {f.TextBox_name.Text, f.TextBox_columns.Text, f.TextBox_turn.Text, f.ComboBox_turndir.Text, f.TextBox_stop.Text, f.TextBox_sortcr.Text})
             f.TextBox_name.Text = "BOX"
             f.TextBox_columns.Text = "3"
+            f.TextBox_stop.Text = "4"
             f.ValidateChildren()
             f.Button_save.PerformClick()
             Assert.Equal({"Bag", "BOX"}, XML_wrapper.Get_xml_data().Select(Function(s) s.namn))
             Assert.Equal(3, XML_wrapper.Get_xml_data()(1).columns)
+            Assert.Equal({"a", "b", "c", "d", ""}, XML_wrapper.Get_xml_data()(1).tags)
 
             f.ComboBox_product.SelectedIndex = 0
             f.Button_del.PerformClick()

@@ -8,7 +8,7 @@ Public Class Settings
     Private _turndir As String
     Private _stopp As Integer
     Private _sortcr As Integer
-    Private _tags As New List(Of String)
+    Private ReadOnly _tags As New List(Of String)
     Public Property namn As String
         Get
             Return _namn
@@ -57,13 +57,10 @@ Public Class Settings
             _sortcr = value
         End Set
     End Property
-    Public Property tags As List(Of String)
+    Public ReadOnly Property tags As List(Of String)
         Get
             Return _tags
         End Get
-        Set(ByVal value As List(Of String))
-            _tags = value
-        End Set
     End Property
     Public Sub New()
     End Sub

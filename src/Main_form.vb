@@ -21,7 +21,7 @@ Public Class Main_form
         Select_type()
 
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_store_params.Click
+    Private Sub btn_store_params_Click(sender As Object, e As EventArgs) Handles btn_store_params.Click
         Dim f = New Settings_form
         f.ShowDialog()
         ' Settings are reloaded after the dialog closes, so edits show without a restart.

@@ -27,7 +27,7 @@ Partial Class Settings_form
         Me.ComboBox_product = New System.Windows.Forms.ComboBox()
         Me.BindingSource_listofsettings = New System.Windows.Forms.BindingSource(Me.components)
         Me.Button_open = New System.Windows.Forms.Button()
-        Me.Label_start = New System.Windows.Forms.Label()
+        Me.Label_columns = New System.Windows.Forms.Label()
         Me.TextBox_columns = New System.Windows.Forms.TextBox()
         Me.BindingSource_settings = New System.Windows.Forms.BindingSource(Me.components)
         Me.TextBox_turn = New System.Windows.Forms.TextBox()
@@ -40,7 +40,7 @@ Partial Class Settings_form
         Me.Button_del = New System.Windows.Forms.Button()
         Me.Label_turndir = New System.Windows.Forms.Label()
         Me.ComboBox_turndir = New System.Windows.Forms.ComboBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label_sortcr = New System.Windows.Forms.Label()
         Me.TextBox_sortcr = New System.Windows.Forms.TextBox()
         CType(Me.BindingSource_listofsettings, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BindingSource_settings, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -79,14 +79,14 @@ Partial Class Settings_form
         Me.Button_open.Text = "Open"
         Me.Button_open.UseVisualStyleBackColor = True
         '
-        'Label_start
+        'Label_columns
         '
-        Me.Label_start.AutoSize = True
-        Me.Label_start.Location = New System.Drawing.Point(6, 59)
-        Me.Label_start.Name = "Label_start"
-        Me.Label_start.Size = New System.Drawing.Size(47, 13)
-        Me.Label_start.TabIndex = 3
-        Me.Label_start.Text = "Columns"
+        Me.Label_columns.AutoSize = True
+        Me.Label_columns.Location = New System.Drawing.Point(6, 59)
+        Me.Label_columns.Name = "Label_columns"
+        Me.Label_columns.Size = New System.Drawing.Size(47, 13)
+        Me.Label_columns.TabIndex = 3
+        Me.Label_columns.Text = "Columns"
         '
         'TextBox_columns
         '
@@ -190,14 +190,14 @@ Partial Class Settings_form
         Me.ComboBox_turndir.Size = New System.Drawing.Size(43, 21)
         Me.ComboBox_turndir.TabIndex = 14
         '
-        'Label1
+        'Label_sortcr
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(95, 109)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(35, 13)
-        Me.Label1.TabIndex = 15
-        Me.Label1.Text = "Sortcr"
+        Me.Label_sortcr.AutoSize = True
+        Me.Label_sortcr.Location = New System.Drawing.Point(95, 109)
+        Me.Label_sortcr.Name = "Label_sortcr"
+        Me.Label_sortcr.Size = New System.Drawing.Size(35, 13)
+        Me.Label_sortcr.TabIndex = 15
+        Me.Label_sortcr.Text = "Sortcr"
         '
         'TextBox_sortcr
         '
@@ -213,7 +213,7 @@ Partial Class Settings_form
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(202, 157)
         Me.Controls.Add(Me.TextBox_sortcr)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label_sortcr)
         Me.Controls.Add(Me.ComboBox_turndir)
         Me.Controls.Add(Me.Label_turndir)
         Me.Controls.Add(Me.Button_del)
@@ -225,7 +225,7 @@ Partial Class Settings_form
         Me.Controls.Add(Me.TextBox_turn)
         Me.Controls.Add(Me.Label_turn)
         Me.Controls.Add(Me.TextBox_columns)
-        Me.Controls.Add(Me.Label_start)
+        Me.Controls.Add(Me.Label_columns)
         Me.Controls.Add(Me.Button_open)
         Me.Controls.Add(Me.ComboBox_product)
         Me.Controls.Add(Me.Label_product)
@@ -240,7 +240,7 @@ Partial Class Settings_form
     Friend WithEvents Label_product As System.Windows.Forms.Label
     Friend WithEvents ComboBox_product As System.Windows.Forms.ComboBox
     Friend WithEvents Button_open As System.Windows.Forms.Button
-    Friend WithEvents Label_start As System.Windows.Forms.Label
+    Friend WithEvents Label_columns As System.Windows.Forms.Label
     Friend WithEvents TextBox_columns As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_turn As System.Windows.Forms.TextBox
     Friend WithEvents Label_turn As System.Windows.Forms.Label
@@ -254,6 +254,6 @@ Partial Class Settings_form
     Friend WithEvents Label_turndir As System.Windows.Forms.Label
     Friend WithEvents ComboBox_turndir As System.Windows.Forms.ComboBox
     Friend WithEvents BindingSource_settings As System.Windows.Forms.BindingSource
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label_sortcr As System.Windows.Forms.Label
     Friend WithEvents TextBox_sortcr As System.Windows.Forms.TextBox
 End Class

@@ -43,13 +43,13 @@ Public Class XML_wrapper
         Dim doc As New XmlDocument()
         doc.Load(AppDomain.CurrentDomain.BaseDirectory & "datacards.xml")
         ' loopa igenom xml filen och fyll i alla radvärden
-        For Each settingNodes As XmlNode In doc.GetElementsByTagName("Settings")(0).ChildNodes
+        For Each settingNode As XmlNode In doc.GetElementsByTagName("Settings")(0).ChildNodes
             ' Lagra alla värden i Settings klassen
-            Dim settings As New Settings(settingNodes.Attributes("ID").Value, Convert.ToInt32(settingNodes.Item("Columns").InnerText), Convert.ToInt32(settingNodes.Item("Turn").InnerText), settingNodes.Item("Turndir").InnerText, Convert.ToInt32(settingNodes.Item("Stopp").InnerText), Convert.ToInt32(settingNodes.Item("Sortcr").InnerText))
+            Dim settings As New Settings(settingNode.Attributes("ID").Value, Convert.ToInt32(settingNode.Item("Columns").InnerText), Convert.ToInt32(settingNode.Item("Turn").InnerText), settingNode.Item("Turndir").InnerText, Convert.ToInt32(settingNode.Item("Stopp").InnerText), Convert.ToInt32(settingNode.Item("Sortcr").InnerText))
             ' Lagra alla taggar i en lista
-            For Each settingNodes2 As XmlNode In settingNodes.Item("Tags").ChildNodes
+            For Each tagNode As XmlNode In settingNode.Item("Tags").ChildNodes
 
-                settings.tags.Add(settingNodes2.InnerText)
+                settings.tags.Add(tagNode.InnerText)
             Next
 
             settingscol.Add(settings)

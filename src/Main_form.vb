@@ -65,7 +65,7 @@ Public Class Main_form
             If DirectCast(cmb_korttyp.SelectedItem, Settings).turn = 1 Then
                 Dim p = New Param_control(0)
                 p.Name = "param0"
-                p.intext = (DirectCast(cmb_korttyp.SelectedItem, Settings).tags(0))
+                p.intext = DirectCast(cmb_korttyp.SelectedItem, Settings).tags(0)
                 Dyninp_FlowLayoutPanel.Controls.Add(p)
             Else
                 For index = 0 To (DirectCast(cmb_korttyp.SelectedItem, Settings).stopp)
@@ -74,7 +74,7 @@ Public Class Main_form
                     ' Fields are named param0..paramN by index. Saving and sorting find them by
                     ' these names, so the naming must stay in step with that lookup.
                     p.Name = "param" & index
-                    p.intext = (DirectCast(cmb_korttyp.SelectedItem, Settings).tags(index))
+                    p.intext = DirectCast(cmb_korttyp.SelectedItem, Settings).tags(index)
                     Dyninp_FlowLayoutPanel.Controls.Add(p)
                 Next
             End If
@@ -101,11 +101,9 @@ Public Class Main_form
     Private Sub Button_save_settings_Click_1(sender As Object, e As EventArgs) Handles Button_save_settings.Click
         Dim lista = New List(Of String)
         For index = 0 To (DirectCast(cmb_korttyp.SelectedItem, Settings).stopp)
-            Dim str = ""
             Dim ctrl() As Control = Dyninp_FlowLayoutPanel.Controls.Find("param" & index, False)
             If ctrl.Length > 0 Then
-                str = DirectCast(ctrl(0), Param_control).intext
-                lista.Add(str)
+                lista.Add(DirectCast(ctrl(0), Param_control).intext)
             Else
                 ' A missing field is stored as a single space, so the saved list always has
                 ' stopp+1 entries.
@@ -147,11 +145,9 @@ Public Class Main_form
         ' SelectedItem. lista always holds stopp+1 entries. A field with no matching control
         ' contributes an empty string.
         For index = 0 To (DirectCast(cmb_korttyp.SelectedItem, Settings).stopp)
-            Dim str = ""
             Dim ctrl() As Control = Dyninp_FlowLayoutPanel.Controls.Find("param" & index, False)
             If ctrl.Length > 0 Then
-                str = DirectCast(ctrl(0), Param_control).intext
-                lista.Add(str)
+                lista.Add(DirectCast(ctrl(0), Param_control).intext)
             Else
                 lista.Add("")
             End If
@@ -168,13 +164,9 @@ Public Class Main_form
             Case 1
                 _listofr2c = New List(Of Kortrad2c)
                 Dim counter As Integer
-                Dim _stop As Integer
                 counter = 0
                 Dim counter2 = 0
                 Dim countcr = 1
-
-
-                _stop = DirectCast(cmb_korttyp.SelectedItem, Settings).stopp
 
 
                 While True
@@ -204,9 +196,9 @@ Public Class Main_form
 
                     If _lines(counter2).Contains("¤") Then
 
-                        visadat.AddRange((_lines(counter2).ToString.Split("¤"c)))
+                        visadat.AddRange(_lines(counter2).Split("¤"c))
                     Else
-                        visadat.Add(_lines(counter2).ToString)
+                        visadat.Add(_lines(counter2))
                     End If
 
                     _listofr2c.Add(New Kortrad2c(visadat, visalist))
@@ -234,9 +226,7 @@ Public Class Main_form
                                 countcr = countcr + 1
                             End If
                             If _start > _lines.Length - 1 Then Exit While
-                            Dim tmp As Integer
-                            tmp = _start + counter - counter2
-                            If tmp > _lines.Length - 1 Then
+                            If _start + counter - counter2 > _lines.Length - 1 Then
                                 _stop = ""
                             Else
                                 _stop = _lines(_start + counter - counter2)
@@ -247,14 +237,14 @@ Public Class Main_form
                             Dim visadat = New List(Of String)
                             If _lines(_start).Contains("¤") Then
 
-                                visadat.AddRange((_lines(_start).ToString.Split("¤"c)))
+                                visadat.AddRange(_lines(_start).Split("¤"c))
                             Else
-                                visadat.Add(_lines(_start).ToString)
+                                visadat.Add(_lines(_start))
 
                             End If
                             If _stop.Contains("¤") Then
 
-                                visadat.AddRange((_stop.Split("¤"c)))
+                                visadat.AddRange(_stop.Split("¤"c))
                             Else
                                 visadat.Add(_stop)
                             End If
@@ -310,13 +300,13 @@ Public Class Main_form
                             Dim visadat = New List(Of String)
                             If _lines(_start).Contains("¤") Then
 
-                                visadat.AddRange((_lines(_start).ToString.Split("¤"c)))
+                                visadat.AddRange(_lines(_start).Split("¤"c))
                             Else
-                                visadat.Add(_lines(_start).ToString)
+                                visadat.Add(_lines(_start))
                             End If
                             If _stop.Contains("¤") Then
 
-                                visadat.AddRange((_stop.Split("¤"c)))
+                                visadat.AddRange(_stop.Split("¤"c))
                             Else
                                 visadat.Add(_stop)
                             End If
@@ -353,7 +343,6 @@ Public Class Main_form
             ' least columns-1.
             Case Else
                 _listofr2c = New List(Of Kortrad2c)
-                Dim counter As Integer = DirectCast(cmb_korttyp.SelectedItem, Settings).stopp
                 Dim counterrad = 0
                 Dim counter3 = 0
                 Dim countcr = 1
@@ -363,12 +352,7 @@ Public Class Main_form
                     counterrad = 0
                     For i = 0 To DirectCast(cmb_korttyp.SelectedItem, Settings).columns - 1
                         If counterrad = DirectCast(cmb_korttyp.SelectedItem, Settings).turn Then
-                            counter = DirectCast(cmb_korttyp.SelectedItem, Settings).stopp
                             countcr = countcr + 1
-                        End If
-                        Dim _stop As String
-                        If counter3 + DirectCast(cmb_korttyp.SelectedItem, Settings).turn <= _lines.Length - 1 Then
-                            _stop = _lines(counter3 + DirectCast(cmb_korttyp.SelectedItem, Settings).turn)
                         End If
 
 
@@ -377,9 +361,9 @@ Public Class Main_form
                         If counter3 > _lines.Length - 1 Then Exit For
                         If _lines(counter3).Contains("¤") Then
 
-                            visadat.AddRange((_lines(counter3).ToString.Split("¤"c)))
+                            visadat.AddRange(_lines(counter3).Split("¤"c))
                         Else
-                            visadat.Add(_lines(counter3).ToString)
+                            visadat.Add(_lines(counter3))
 
                         End If
                         Select Case (lista(counterrad))
@@ -393,7 +377,6 @@ Public Class Main_form
 
 
                         counterrad = counterrad + 1
-                        counter = counter - 1
                         counter3 = counter3 + 1
 
                     Next
@@ -449,7 +432,7 @@ Public Class Main_form
                 End If
             Next
             For i = 0 To (r.visailist.Count - 1)
-                listitem.SubItems.Add((r.visailist(i)))
+                listitem.SubItems.Add(r.visailist(i))
             Next
             ListView_out.Items.Add(listitem)
         Next
